@@ -35,14 +35,22 @@ Namespace Global.SmartStudio.SmartEnterprise
         End Property
 
         ' Writes the grid's lines into the bill after each edit, then shows their amounts and the total.
-        Private Sub ReadLines() Handles LinesGrid.CellEndEdit, LinesGrid.RowsRemoved
-            If _activeBill Is Nothing Then Return
+        Private Sub ReadLines() Handles LinesGrid.CellEndEdit
             _activeBill.Lines.Clear()
             For Each row As DataGridViewRow In LinesGrid.Rows
                 If Not row.IsNewRow Then
                     Dim line = _activeBill.Lines.Rows.Add(row.Cells(0).Value, row.Cells(1).Value, row.Cells(2).Value)
                     row.Cells(3).Value = line("Amount")
                 End If
+            Next
+            ShowTotal()
+        End Sub
+
+        ' Drops the lines of rows the user removed; the grid's empty new row has none, and a closing window keeps them all.
+        Private Sub LinesGrid_RowsRemoved(sender As Object, e As DataGridViewRowsRemovedEventArgs) Handles LinesGrid.RowsRemoved
+            If _activeBill Is Nothing OrElse Disposing Then Return
+            For i = 1 To e.RowCount
+                If e.RowIndex < _activeBill.Lines.Rows.Count Then _activeBill.Lines.Rows.RemoveAt(e.RowIndex)
             Next
             ShowTotal()
         End Sub
