@@ -1,7 +1,6 @@
 Imports SmartStudio.SmartEnterprise
 
 ' Each test starts Form1 as the program does: made, then shown, which runs its Load.
-' A bill set before the form is shown, as its designer sets one, must outlast the showing.
 Public Class Form1Tests
     Private ReadOnly Form As New Form1()
     Private ReadOnly Builder As Invoice_Builder = Form.Invoice_Builder1
@@ -42,6 +41,7 @@ Public Class Form1Tests
         Assert.Equal("Book", Builder.ActiveBill.Lines.Rows(0)("Item"))
     End Sub
 
+    ' A bill set before the form is shown, as its designer sets one, must outlast the showing.
     <Fact>
     Public Sub ActiveBillShowsASetBillAndNothingStartsAnEmptyOne()
         Dim bill As New Bill()
